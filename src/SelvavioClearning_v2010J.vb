@@ -113,7 +113,7 @@ Public Class SelvavioClearning_v2010J
             If subKey IsNot Nothing Then
                 subKey.Close()
                 subKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Ext, True)
-                subKey.DeleteSubKeyTree(BrowserMenu)
+                subKey.DeleteSubKeyTree(BrowserMenu, False)
                 subKey.Close()
 
                 subKey = Nothing

@@ -109,7 +109,7 @@ Public Class SelvavioClearning_v2010K
             If subKey IsNot Nothing Then
                 subKey.Close()
                 subKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Ext, True)
-                subKey.DeleteSubKeyTree(BrowserMenuK)
+                subKey.DeleteSubKeyTree(BrowserMenuK, False)
                 subKey.Close()
 
                 subKey = Nothing

@@ -59,7 +59,7 @@ Public Class CleaningTests
     End Sub
 
     <Fact>
-    Public Sub MissingBrowserMenuKeyIsReportedToTheFormAndTheOtherStepsStillRun()
+    Public Sub AlreadyRemovedBrowserMenuKeyIsNoErrorOnARepeatedRun()
         Dim core As Process = StartProcess(OtherFolder, iBrownie_Core)
         AddRegistryEntries(MenuStr_for_StartupItem, BrowserMenu)
         Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(Microsoft_Windows_CurrentVersion_Ext & "\" & BrowserMenu)
@@ -68,11 +68,11 @@ Public Class CleaningTests
             Dim cleaning As New SelvavioClearning_v2010J()
             cleaning.cleanRunningProcesses()
 
-            Assert.NotEqual(messagesBefore, MainForm.txtMessages.Text)
+            Assert.Equal(messagesBefore, MainForm.txtMessages.Text)
             Assert.True(core.WaitForExit(5000))
             Assert.False(StartupValueExists(MenuStr_for_StartupItem))
             Dim deleteBrowserMenuRegValue As MethodInfo = GetType(SelvavioClearning_v2010J).GetMethod("deleteBrowserMenuRegValue", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Assert.False(CBool(deleteBrowserMenuRegValue.Invoke(cleaning, Nothing)))
+            Assert.True(CBool(deleteBrowserMenuRegValue.Invoke(cleaning, Nothing)))
         Finally
             EndAll({core})
         End Try
