@@ -11,28 +11,26 @@ Public Class SelvavioClearning_v2010J
     ''' Rebuilt on each cleanRunningProcesses call, so it only lists processes matched in the latest
     ''' run.
     ''' </summary>
-    Friend aq As List(Of n)
+    Friend EndedProcesses As List(Of EndedProcess)
     Public Sub cleanRunningProcesses()
-        aq = New List(Of n)()
+        EndedProcesses = New List(Of EndedProcess)()
 
         '关闭进程
         killProcess()
 
-        Dim bln_del_startup_regvalue As Boolean = deleteStartupRegValue()
+        deleteStartupRegValue()
 
-        Dim bln_del_browser_regvalue = deleteBrowserMenuRegValue()
+        deleteBrowserMenuRegValue()
 
         closeIbrownieCore()
 
     End Sub
 
     Private Sub killProcess()
-        Dim MachineName As String = Environment.MachineName
 
         '强行结束某些进程 防止文件重命名失败
-        Dim AllProcess() As Process = Process.GetProcesses(MachineName)
-        Dim length As Integer = AllProcess.Length
-        For i As Integer = 0 To length - 1
+        Dim AllProcess() As Process = Process.GetProcesses(Environment.MachineName)
+        For i As Integer = 0 To AllProcess.Length - 1
 
             Dim canKill As Boolean = False
             ' ProcessName has no extension and is lowered here, and StrComp is binary, so a name
@@ -64,18 +62,17 @@ Public Class SelvavioClearning_v2010J
             If canKill Then
 
                 ' Records the original-case ProcessName, not the lowered copy.
-                Dim [single] As New n With {.au = AllProcess(i).Id, .av = AllProcess(i).ProcessName, .aw = "KILLED"}
+                Dim endedProcess As New EndedProcess With {.Id = AllProcess(i).Id, .Name = AllProcess(i).ProcessName, .Status = "KILLED"}
 
                 Try
                     AllProcess(i).Kill() '强行结束进程
 
                 Catch ex As Exception
                     ' A failed Kill keeps the entry with the error text and the loop continues.
-                    [single].aw = "kill sysProcess failed:" + ex.Message()
+                    endedProcess.Status = "kill sysProcess failed:" + ex.Message()
                 End Try
 
-                aq.Add([single])
-                [single] = Nothing
+                EndedProcesses.Add(endedProcess)
             End If
 
         Next
@@ -83,7 +80,6 @@ Public Class SelvavioClearning_v2010J
     End Sub
 
     Private Function deleteStartupRegValue() As Boolean
-        Dim result As Boolean = True
         Try
             Dim RegKeyStartup As RegistryKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Run, True)
             If RegKeyStartup IsNot Nothing Then
@@ -92,10 +88,9 @@ Public Class SelvavioClearning_v2010J
                 RegKeyStartup.DeleteValue(MenuStr_for_StartupItem, False)
 
                 RegKeyStartup.Close()
-                RegKeyStartup = Nothing
             End If
         Catch ex As Exception                                           '可能存在权限不足的异常
-            Uninstall.fh(ex.Message)
+            Uninstall.ShowMessage(ex.Message)
             Return False
         End Try
 
@@ -104,7 +99,6 @@ Public Class SelvavioClearning_v2010J
     End Function
 
     Private Function deleteBrowserMenuRegValue() As Boolean
-        Dim result As Boolean = True
 
         Try
             ' This key only gates the deletion; when it is absent nothing is removed and True is
@@ -115,11 +109,9 @@ Public Class SelvavioClearning_v2010J
                 subKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Ext, True)
                 subKey.DeleteSubKeyTree(BrowserMenu, False)
                 subKey.Close()
-
-                subKey = Nothing
             End If
         Catch ex As Exception                                           '可能存在权限不足的异常
-            Uninstall.fh(ex.Message)
+            Uninstall.ShowMessage(ex.Message)
             Return False
         End Try
 
@@ -127,10 +119,10 @@ Public Class SelvavioClearning_v2010J
     End Function
 
 
-    Friend Structure n
-        Friend au As Integer
-        Friend av As String
-        Friend aw As String
+    Friend Structure EndedProcess
+        Friend Id As Integer
+        Friend Name As String
+        Friend Status As String
 
         ''' <summary>
         ''' 类型转换为字符串
@@ -138,8 +130,7 @@ Public Class SelvavioClearning_v2010J
         Public Overrides Function ToString() As String
             ' Id 1234, name "sample", status "KILLED" gives "1234:sample", a line break, then
             ' "KILLED".
-            Dim result As String = au.ToString + ":" & av & vbNewLine & aw
-            Return result
+            Return Id.ToString + ":" & Name & vbNewLine & Status
         End Function
 
     End Structure
@@ -147,7 +138,7 @@ Public Class SelvavioClearning_v2010J
     Private Sub closeIbrownieCore()
         Try
             ' Wait=True with no timeout blocks until the command exits; launch errors are ignored.
-            Dim return_value As Integer = Shell(SelvavioClear_closehibrowserCoreProcess, AppWinStyle.Hide, True)
+            Shell(SelvavioClear_closehibrowserCoreProcess, AppWinStyle.Hide, True)
         Catch ex As Exception
 
         End Try

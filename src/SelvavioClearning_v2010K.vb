@@ -12,9 +12,9 @@ Public Class SelvavioClearning_v2010K
     ''' <summary>
     ''' Replaced on each cleanRunningProcesses call, so earlier runs are not kept.
     ''' </summary>
-    Friend ax As List(Of p)
+    Friend EndedProcesses As List(Of EndedProcess)
     Public Sub cleanRunningProcesses()
-        ax = New List(Of p)
+        EndedProcesses = New List(Of EndedProcess)
 
         '强制终止运行进程...
         killProcess()
@@ -22,18 +22,16 @@ Public Class SelvavioClearning_v2010K
         ' Its result is not checked, so a registry failure does not stop the later steps.
         deleteStartupRegValue()
 
-        Dim bln_del_browser_regvalue = deleteBrowserMenuRegValue()
+        deleteBrowserMenuRegValue()
 
         closeIbrownieCore()
 
     End Sub
 
     Private Sub killProcess()
-        Dim MachineName As String = Environment.MachineName
         '强行结束某些进程 防止文件重命名失败
-        Dim AllProcess() As Process = Process.GetProcesses(MachineName)
-        Dim length As Integer = AllProcess.Length
-        For i As Integer = 0 To length - 1
+        Dim AllProcess() As Process = Process.GetProcesses(Environment.MachineName)
+        For i As Integer = 0 To AllProcess.Length - 1
             Dim canKill As Boolean = False
             ' Names are lowered and compared byte for byte, so the constants must be all lower
             ' case to match.
@@ -62,17 +60,16 @@ Public Class SelvavioClearning_v2010K
             If canKill Then
 
                 ' One entry per matched process, marked "KILLED" unless Kill throws.
-                Dim [single] As New p With {.ba = AllProcess(i).Id, .bb = AllProcess(i).ProcessName, .bc = "KILLED"}
+                Dim endedProcess As New EndedProcess With {.Id = AllProcess(i).Id, .Name = AllProcess(i).ProcessName, .Status = "KILLED"}
 
                 Try
                     AllProcess(i).Kill() '强行结束进程
 
                 Catch ex As Exception
-                    [single].bc = "kill sysProcess failed:" + ex.Message()
+                    endedProcess.Status = "kill sysProcess failed:" + ex.Message()
                 End Try
 
-                ax.Add([single])
-                [single] = Nothing
+                EndedProcesses.Add(endedProcess)
             End If
 
         Next
@@ -80,7 +77,6 @@ Public Class SelvavioClearning_v2010K
     End Sub
 
     Private Function deleteStartupRegValue() As Boolean
-        Dim result As Boolean = True
         Try
             Dim RegKeyStartup As RegistryKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Run, True)
             If RegKeyStartup IsNot Nothing Then
@@ -89,10 +85,9 @@ Public Class SelvavioClearning_v2010K
                 RegKeyStartup.DeleteValue(MenuStr_for_StartupItemK, False)
 
                 RegKeyStartup.Close()
-                RegKeyStartup = Nothing
             End If
         Catch ex As Exception                                           '可能存在权限不足的异常
-            Uninstall.fh(ex.Message)
+            Uninstall.ShowMessage(ex.Message)
             Return False
         End Try
 
@@ -101,7 +96,6 @@ Public Class SelvavioClearning_v2010K
     End Function
 
     Private Function deleteBrowserMenuRegValue() As Boolean
-        Dim result As Boolean = True
 
         Try
             ' Nothing under Ext is touched unless this key exists; absence still returns True.
@@ -111,12 +105,10 @@ Public Class SelvavioClearning_v2010K
                 subKey = Registry.LocalMachine.OpenSubKey(Microsoft_Windows_CurrentVersion_Ext, True)
                 subKey.DeleteSubKeyTree(BrowserMenuK, False)
                 subKey.Close()
-
-                subKey = Nothing
             End If
 
         Catch ex As Exception                                           '可能存在权限不足的异常
-            Uninstall.fh(ex.Message)
+            Uninstall.ShowMessage(ex.Message)
             Return False
         End Try
 
@@ -125,10 +117,10 @@ Public Class SelvavioClearning_v2010K
     End Function
 
 
-    Friend Structure p
-        Friend ba As Integer
-        Friend bb As String
-        Friend bc As String
+    Friend Structure EndedProcess
+        Friend Id As Integer
+        Friend Name As String
+        Friend Status As String
 
         ''' <summary>
         ''' 类型转换为字符串
@@ -136,8 +128,7 @@ Public Class SelvavioClearning_v2010K
         Public Overrides Function ToString() As String
             ' Id 42, name "sample", status "KILLED" gives "42:sample", a line break, then
             ' "KILLED".
-            Dim result As String = ba.ToString + ":" & bb & vbNewLine & bc
-            Return result
+            Return Id.ToString + ":" & Name & vbNewLine & Status
         End Function
 
     End Structure
@@ -145,7 +136,7 @@ Public Class SelvavioClearning_v2010K
     Private Sub closeIbrownieCore()
         Try
             ' Hidden window; the call waits until the command finishes and any error is discarded.
-            Dim return_value As Integer = Shell(SelvavioClear_closehibrowserCoreProcessK, AppWinStyle.Hide, True)
+            Shell(SelvavioClear_closehibrowserCoreProcessK, AppWinStyle.Hide, True)
         Catch ex As Exception
 
         End Try

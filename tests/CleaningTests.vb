@@ -15,7 +15,7 @@ Public Class CleaningTests
 
             For Each p As Process In started
                 Assert.True(p.WaitForExit(5000))
-                Assert.Contains(cleaning.aq, Function(entry) entry.au = p.Id AndAlso entry.aw = "KILLED")
+                Assert.Contains(cleaning.EndedProcesses, Function(entry) entry.Id = p.Id AndAlso entry.Status = "KILLED")
             Next
             Assert.False(StartupValueExists(MenuStr_for_StartupItem))
             Assert.False(BrowserMenuExists(BrowserMenu))
@@ -35,7 +35,7 @@ Public Class CleaningTests
 
             For Each p As Process In started
                 Assert.True(p.WaitForExit(5000))
-                Assert.Contains(cleaning.ax, Function(entry) entry.ba = p.Id AndAlso entry.bc = "KILLED")
+                Assert.Contains(cleaning.EndedProcesses, Function(entry) entry.Id = p.Id AndAlso entry.Status = "KILLED")
             Next
             Assert.False(StartupValueExists(MenuStr_for_StartupItemK))
             Assert.False(BrowserMenuExists(BrowserMenuK))
@@ -52,7 +52,7 @@ Public Class CleaningTests
             cleaning.cleanRunningProcesses()
 
             Assert.False(elsewhere.WaitForExit(500))
-            Assert.DoesNotContain(cleaning.aq, Function(entry) entry.au = elsewhere.Id)
+            Assert.DoesNotContain(cleaning.EndedProcesses, Function(entry) entry.Id = elsewhere.Id)
         Finally
             EndAll({elsewhere})
         End Try
