@@ -16,9 +16,9 @@ Public Class SelvavioProxyForUnInstall
     Public cStrGoodURI As String = cUrlSelvavio2            '这是要调用的实际uri.
 
 
-    Private b_Check1_Passed As Boolean = False
+    Private b_Network_OK As Boolean = False
 
-    Private b_check22Ok_Passd As Boolean = False
+    Private b_Service_URL_OK As Boolean = False
 
     Public Function loginUninstall(ByVal inEmail As String, ByVal inPassword As String) As ULong
         Dim iret As ULong = 0
@@ -29,12 +29,11 @@ Public Class SelvavioProxyForUnInstall
 
         If Me.Check_Is_Server_OK = True Then
             Try
-                Dim bro As New SelvavioWebService.Service1SoapClient()
-                bro.Endpoint.Address = New System.ServiceModel.EndpointAddress(Me.cStrGoodURI)
+                Dim client As New SelvavioWebService.Service1SoapClient()
+                client.Endpoint.Address = New System.ServiceModel.EndpointAddress(Me.cStrGoodURI)
 
-                iret = bro.inbhllihf43tgfewli("", inEmail, inPWDEncrypted, "YOUR_UNINSTALL_KEY")
-                bro.Close()
-                bro = Nothing
+                iret = client.inbhllihf43tgfewli("", inEmail, inPWDEncrypted, "YOUR_UNINSTALL_KEY")
+                client.Close()
             Catch ex As Exception
                 Me.Handle_Server_Fault()
             End Try
@@ -47,12 +46,9 @@ Public Class SelvavioProxyForUnInstall
         Dim rett As Boolean = False
 
         '先看一檢能否連上任一大主機.
-        Dim b_Check1_network_ok As Boolean
-        b_Check1_network_ok = Me.Check1_2()
-
-        If b_Check1_network_ok = True Then
+        If Me.Check_Is_Network_OK() = True Then
             Do While Not rett And (Me.m_iTryURLOption < 7)
-                If Check22_MaybeNextOne() Then
+                If Try_Service_URL() Then
                     rett = True
                 End If
             Loop
@@ -63,14 +59,14 @@ Public Class SelvavioProxyForUnInstall
     End Function
 
     Private Sub Handle_Server_Fault()
-        Me.b_check22Ok_Passd = False
-        Me.b_Check1_Passed = False
+        Me.b_Service_URL_OK = False
+        Me.b_Network_OK = False
     End Sub
 
-    Private Function Check22_MaybeNextOne() As Boolean
+    Private Function Try_Service_URL() As Boolean
         Dim rett As Boolean = False
 
-        If b_check22Ok_Passd = True Then
+        If b_Service_URL_OK = True Then
             rett = True
             Return rett
         End If
@@ -104,51 +100,48 @@ Public Class SelvavioProxyForUnInstall
             Me.m_iTryURLOption = 1
         Else
             Try
-                Dim tet As String
-                Dim bro As New SelvavioWebService.Service1SoapClient()
-                bro.Endpoint.Address = New System.ServiceModel.EndpointAddress(sUri)
-                tet = bro.HelloWorld
-                bro.Close()
+                Dim client As New SelvavioWebService.Service1SoapClient()
+                client.Endpoint.Address = New System.ServiceModel.EndpointAddress(sUri)
+                client.HelloWorld()
+                client.Close()
                 rett = True
             Catch ex As Exception
                 Me.m_iTryURLOption += 1
             End Try
         End If
 
-        Me.b_check22Ok_Passd = rett
+        Me.b_Service_URL_OK = rett
 
         Return rett
 
     End Function
 
-    Private Function Check1_2() As Boolean
+    Private Function Check_Is_Network_OK() As Boolean
         Dim rett As Boolean = False
 
-        If b_Check1_Passed Then
+        If b_Network_OK Then
             rett = True
             Return rett
         End If
 
         Try
-            Dim sq As System.Net.WebResponse
-            Dim shit As New Uri("http://www.google.com")
-            Dim wreq As System.Net.WebRequest
-            wreq = System.Net.WebRequest.Create(shit)
+            Dim response As System.Net.WebResponse
+            Dim probeUri As New Uri("http://www.google.com")
+            Dim request As System.Net.WebRequest
+            request = System.Net.WebRequest.Create(probeUri)
             Try
-                sq = wreq.GetResponse()
+                response = request.GetResponse()
                 rett = True
-                sq.Close()
+                response.Close()
             Catch ex As Exception
 
             End Try
-
-            wreq = Nothing
 
         Catch ex As Exception
 
         End Try
 
-        b_Check1_Passed = rett
+        b_Network_OK = rett
         Return rett
     End Function
 
