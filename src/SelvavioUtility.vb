@@ -12,7 +12,6 @@ Public Class SelvavioUtility
         Try
             szData = System.Text.Encoding.UTF8.GetBytes(strData)
             retVal = md5.ComputeHash(szData)
-            md5 = Nothing
 
             sRet = sConvBytesToString(retVal)
 
@@ -20,7 +19,7 @@ Public Class SelvavioUtility
 
         End Try
 
-        Return sRet.ToString()
+        Return sRet
     End Function
 
     Private Shared Function sConvBytesToString(ByVal inData() As Byte) As String
@@ -39,7 +38,7 @@ Public Class SelvavioUtility
         Dim rt As String = ""
 
         Try
-            sKey = sConvBytesToString(sKey)
+            sKey = ReverseString(sKey)
             des.Key = hashMD5.ComputeHash(System.Text.Encoding.ASCII.GetBytes(sKey))    'set the secret key for the tripleDES algorithm   
             des.Mode = CipherMode.ECB                                    'mode of operation. there are other 4 modes.   
             Dim desencrypt As ICryptoTransform = des.CreateEncryptor()    'strart an encryptor   
@@ -61,7 +60,7 @@ Public Class SelvavioUtility
         Dim rt As String = ""
 
         Try
-            sKey = sConvBytesToString(sKey)
+            sKey = ReverseString(sKey)
             des.Key = hashMD5.ComputeHash(System.Text.Encoding.ASCII.GetBytes(sKey))
             des.Mode = CipherMode.ECB
             Dim desdencrypt As ICryptoTransform = des.CreateDecryptor()
@@ -77,23 +76,20 @@ Public Class SelvavioUtility
 
     End Function
 
-    '为防止调试对此类中逻辑流程进行跟踪，这里对方法名进行了变形
-    Private Shared Function sConvBytesToString(ByVal inData As String) As String
+    Private Shared Function ReverseString(ByVal inData As String) As String
 
-        Dim zhuanzhhih As New StringBuilder()
-        Dim inCip As Integer
-        Dim shit As Integer
+        Dim reversed As New StringBuilder()
+        Dim offset As Integer
+        Dim position As Integer
         Dim sRtn As String = ""
-        Dim tring As String = ""
 
         Try
-            For inCip = 1 To inData.Length
-                shit = inData.Length - inCip + 1
+            For offset = 1 To inData.Length
+                position = inData.Length - offset + 1
 
-                zhuanzhhih.Append(Mid(inData, shit, 1))
+                reversed.Append(Mid(inData, position, 1))
             Next
-            tring = zhuanzhhih.ToString()
-            sRtn = zhuanzhhih.ToString()
+            sRtn = reversed.ToString()
         Catch ex As Exception
 
         End Try
